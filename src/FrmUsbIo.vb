@@ -245,7 +245,7 @@ Partial Friend Class FrmUsbIo
         Dim pt As Short
         Dim pdat As Short
 
-        For pt = 0 To 7
+        For pt = 0 To 3
             pdat = 0
             USB_IO.PortOut(pt, pdat)
         Next pt

@@ -49,13 +49,16 @@ Public Class FrmUsbIoTests
         Assert.True(form.Timer1.Enabled)
     End Sub
 
-    <Fact> Public Sub StartOn32PortBoardDisablesPorts4To7AndCopiesOnly0To3()
+    <Fact> Public Sub StartOn32PortBoardDisablesPorts4To7AndCopiesAndClearsOnly0To3()
         Dim form As FrmUsbIo = Start("O32-I32")
         Assert.Equal(1S, USB_IO.ExtIoF)
         Assert.False(form.lblOut(4).Enabled)
         Assert.False(form.lblInp(7).Enabled)
         form.CmdOutTest.PerformClick()
         Assert.Equal(New Byte() {1, 2, 4, 8, 0, 0, 0, 0}, Outputs())
+        USB_IO.PortOut(4, &H10S)
+        form.CmdOutClr.PerformClick()
+        Assert.Equal(New Byte() {0, 0, 0, 0, &H10, 0, 0, 0}, Outputs())
     End Sub
 
     <Fact> Public Sub DisplayShowsEachPortsBitsWithBit0Leftmost()
