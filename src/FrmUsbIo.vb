@@ -52,10 +52,7 @@ Partial Friend Class FrmUsbIo
     End Property
 
     Private Sub FrmUsbIo_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Dim Block_IO_data(8) As Byte
-
         Dim pt As Short
-        Dim bitdata(4) As Byte
 
         DefInstance.Top = VB6.TwipsToPixelsY(500)
         DefInstance.Left = VB6.TwipsToPixelsX(200)
@@ -105,10 +102,8 @@ Partial Friend Class FrmUsbIo
 
 
     Private Sub FrmUsbIo_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        Dim Cancel As Short = eventArgs.Cancel
         Timer1.Enabled = False
         USB_IO.USB_Close() 'usb_close
-        eventArgs.Cancel = Cancel
     End Sub
 
     Private Sub FrmUsbIo_Closed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Closed
@@ -118,10 +113,7 @@ Partial Friend Class FrmUsbIo
 
     Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
         Dim msg As String
-        Dim bitdata(4) As Byte
         Dim pt, bn As Short
-        Dim Block_IO_data(8) As Byte
-        Dim Status_data(4) As Byte
 
         USB_IO.GetIOport()
         'Input Data
@@ -167,11 +159,8 @@ Partial Friend Class FrmUsbIo
         Dim pt As Single
         Dim msg As String
         Dim bn As Single
-        Dim Block_IO_data(16) As Byte
         Dim bck, idx, nn As Short
         Dim xp1, yp2, xp2 As Single
-        Dim ZC As Short = eventArgs.Button \ &H100000
-        Dim SC As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
         Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         idx = lblOut.GetIndex(eventSender)
