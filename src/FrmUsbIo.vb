@@ -190,19 +190,14 @@ Partial Friend Class FrmUsbIo
         If bck And nn Then
             msg = lblOut(idx).Text
 
-            Dim ch1, ch2 As Short
             ' The choice follows the displayed text, which can lag the port by one 50 ms tick; the
             ' label updates only on the next tick.
             If Mid(msg, bn + 1, 2) = " 0" Then
                 'Bit ON
-                ch1 = idx
-                ch2 = bn \ 2
-                USB_IO.BitOn(ch1, ch2)
+                USB_IO.BitOn(idx, bn \ 2)
             Else
                 'Bit OFF
-                ch2 = idx
-                ch1 = bn \ 2
-                USB_IO.BitOff(ch2, ch1)
+                USB_IO.BitOff(idx, bn \ 2)
             End If
             Beep()
         End If
