@@ -71,14 +71,12 @@ Partial Friend Class FrmUsbIo
         USB_IO.ExtIoF = (USB_IO.Status_data(0) And 1)
 
         If USB_IO.ExtIoF = 0 Then 'when external port is Input (I/O is divided 4-4 byte )
-            ' FromOle reads BGR order, so &HFFFF& is yellow and &HFFFF00 cyan, which match the
-            ' designer colors.
             For pt = 4 To 7
                 'Out Port
-                lblOut(pt).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFFFF&)
+                lblOut(pt).ForeColor = System.Drawing.Color.Yellow
                 lblOut(pt).Enabled = True
                 'Input Port
-                lblInp(pt).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFFFF00)
+                lblInp(pt).ForeColor = System.Drawing.Color.Cyan
                 lblInp(pt).Enabled = True
             Next pt
         Else
@@ -86,10 +84,10 @@ Partial Friend Class FrmUsbIo
             'Input Port
             For pt = 4 To 7
                 'Out Port
-                lblOut(pt).ForeColor = System.Drawing.ColorTranslator.FromOle(&H808080)
+                lblOut(pt).ForeColor = System.Drawing.Color.Gray
                 lblOut(pt).Enabled = False
                 'Input Port
-                lblInp(pt).ForeColor = System.Drawing.ColorTranslator.FromOle(&H808080)
+                lblInp(pt).ForeColor = System.Drawing.Color.Gray
                 lblInp(pt).Enabled = False
             Next
         End If
