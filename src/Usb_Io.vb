@@ -1,6 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports System.Runtime.InteropServices
 Imports Microsoft.VisualBasic.Compatibility
 Module USB_IO
 	
@@ -30,7 +29,7 @@ Module USB_IO
 
 	Public lngHandle As Integer ' Variable to hold device handle
 	Public strWriteBuffer As String ' Variable to hold characters to write
-	Public lngBytesWritten As Long ' Variable to hold number of bytes written
+	Public lngBytesWritten As Integer ' Variable to hold number of bytes written
 	Public strRead As String
 	Public lngBytesRead As Integer ' Variable to hold number of bytes received
 	Public lngTotalBytesRead As Integer ' Variable to hold number of total bytes received
@@ -146,7 +145,7 @@ Module USB_IO
 		
 		' Every command ends with a carriage return. USB_Read treats the same character as the end
 		' of a reply, so both ends must use the same terminator.
-		strWriteBuffer = WrtMes & Chr(&HDS)
+		strWriteBuffer = WrtMes & vbCr
 		lngBytesWritten = 0 ' Zero bytes written
 		If FT_Write(lngHandle, strWriteBuffer, Len(strWriteBuffer), lngBytesWritten) <> FT_OK Then
 			DspWr = "Write Failed" : DspErrMs(DspWr)
@@ -173,7 +172,7 @@ Module USB_IO
 			' board makes this call return 0 bytes after about 2 s. That sets flTimedout and ends
 			' the reply.
 			ftStatus = FT_Read(lngHandle, strReadBuffer.Value, 1, lngBytesRead)
-			If EndOfData = True And (strReadData = Chr(&HDS) = True) Then
+			If EndOfData = True And strReadData = vbCr Then
 				EndOfData1 = True
 				Exit Do
 			End If
@@ -182,7 +181,7 @@ Module USB_IO
 			If ftStatus = FT_OK Or ftStatus = FT_IO_ERROR Then
 				If lngBytesRead > 0 Then ' If data received
 					strReadData = Left(strReadBuffer.Value, 1)
-					If strReadData = Chr(&HDS) Then
+					If strReadData = vbCr Then
 						EndOfData = True
 					ElseIf strReadData >= " " Then
 						strRead = strRead & strReadData
@@ -474,15 +473,11 @@ Module USB_IO
 	Private Sub USB_Close_ReOpen()
 		' Waits about 10 ms before closing, between close and open, and after opening. A failed
 		' reopen ends the application.
-		Dim tc As Short
-        tc = 10
-        Call WaitH(tc)
+        Call WaitH(10)
         USB_Close()
-        tc = 10
-        Call WaitH(tc)
+        Call WaitH(10)
         USB_Open()
-        tc = 10
-        Call WaitH(tc)
+        Call WaitH(10)
 	End Sub
 	
 	''=============================================
@@ -494,15 +489,14 @@ Module USB_IO
 	''=============================================
 	Public Sub GetStatus()
 		Dim DspWr As String
-		Dim cnt1, TcC As Short
+		Dim cnt1 As Short
 		
 		cnt1 = 3
         Do
             USB_Write("EE")
 
-            TcC = 10
             ' Pauses about 10 ms after the write before reading.
-            Call WaitH(TcC)
+            Call WaitH(10)
             DspWr = USB_Read(1)
             If DspWr = "" Then
                 USB_Close_ReOpen()
@@ -523,12 +517,12 @@ Module USB_IO
 			Status_data(0) = 0
 			ExtIoF = 0
 		End If
-		TcC = 10 : Call WaitH(TcC)
+		Call WaitH(10)
 
 		cnt1 = 3
 		Do 
 			USB_Write("V")
-			TcC = 10 : Call WaitH(TcC)
+			Call WaitH(10)
 			DspWr = USB_Read(1)
 			' This loop does not reconnect on an empty reply. It accepts any reply that starts
 			' with "U" and keeps the whole reply in VerStr.
