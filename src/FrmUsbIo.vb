@@ -157,7 +157,7 @@ Partial Friend Class FrmUsbIo
         Dim pt As Single
         Dim msg As String
         Dim bn As Single
-        Dim bck, idx, nn As Short
+        Dim hitX, idx, hitY As Short
         Dim xp1, yp2, xp2 As Single
         Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
         Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
@@ -173,19 +173,19 @@ Partial Friend Class FrmUsbIo
         bn = (xp2 \ xp1) * 2
         xp2 = xp2 Mod xp1
 
-        ' bck and nn become True (-1) only for a hit inside a cell; otherwise they stay 0, which
+        ' hitX and hitY become True (-1) only for a hit inside a cell; otherwise they stay 0, which
         ' blocks the toggle.
-        bck = 0
+        hitX = 0
         'X Direction
-        If 24 <= xp2 And xp2 <= 168 And bn <= 14 Then bck = True
+        If 24 <= xp2 And xp2 <= 168 And bn <= 14 Then hitX = True
 
         'Y Direction
         pt = (yp2 \ xp1)
         yp2 = yp2 Mod xp1
-        If 24 <= yp2 And yp2 <= 144 And pt = &H0 Then nn = True
+        If 24 <= yp2 And yp2 <= 144 And pt = &H0 Then hitY = True
 
         'Bit ON/OFF
-        If bck And nn Then
+        If hitX And hitY Then
             msg = lblOut(idx).Text
 
             ' The choice follows the displayed text, which can lag the port by one 50 ms tick; the
